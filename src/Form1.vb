@@ -6,7 +6,7 @@ Public Class Form1
     Private Sub btnGerarArrayNumeros_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGerarArrayNumeros.Click
         ' The space and the period are delimiters too, so "1.5" becomes 1 and 5, and a two-word
         ' name becomes two entries.
-        Dim delimiters As String() = {",", ".", "!", "?", ";", ":", " "}
+        Dim delimiters As String() = {",", ".", "!", "?", ";", ":", " ", vbCr, vbLf}
 
         Try
             nomes = txtNomes.Text.Split(delimiters, StringSplitOptions.RemoveEmptyEntries)
@@ -114,7 +114,7 @@ Public Class Form1
         Dim sbFrutas As New Text.StringBuilder
 
         For Each item As String In frutasOrdenadas
-            sbFrutas.AppendLine(item & ", ")
+            sbFrutas.Append(item & ", ")
         Next
 
         lbResultado.Items.Add(sbFrutas)
