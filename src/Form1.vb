@@ -137,8 +137,12 @@ Public Class Form1
     Private Sub btnElementAt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnElementAt.Click
         ajeitaListBox(btnElementAt)
         'retorna o elemento 5 da lista ou seja sexto numero
-        Dim segundo As Integer = numeros.ElementAt(5)
-        lbResultado.Items.Add("O elemento no índice 5 é  :  " & segundo.ToString())
+        Try
+            Dim segundo As Integer = numeros.ElementAt(5)
+            lbResultado.Items.Add("O elemento no índice 5 é  :  " & segundo.ToString())
+        Catch ex As ArgumentOutOfRangeException
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
 #End Region
@@ -160,18 +164,22 @@ Public Class Form1
 
 
     Private Sub btnLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLast.Click
-        ' The default input gives 1 and 78. An empty list, or one with no even number, throws
-        ' before anything is shown.
+        ' The default input gives 1 and 78. An empty list, or one with no even number, shows the
+        ' exception's message instead.
         ajeitaListBox(btnLast)
 
-        'seleciona o último elemento
-        Dim ultimoNumero = numeros.Last()
+        Try
+            'seleciona o último elemento
+            Dim ultimoNumero = numeros.Last()
 
-        'seleciona o último elemento par 
-        Dim ultimoNumeroPar = numeros.Last(Function(n) n Mod 2 = 0)
+            'seleciona o último elemento par 
+            Dim ultimoNumeroPar = numeros.Last(Function(n) n Mod 2 = 0)
 
-        lbResultado.Items.Add("Último número : " & ultimoNumero.ToString())
-        lbResultado.Items.Add("Último número par : " & ultimoNumeroPar.ToString())
+            lbResultado.Items.Add("Último número : " & ultimoNumero.ToString())
+            lbResultado.Items.Add("Último número par : " & ultimoNumeroPar.ToString())
+        Catch ex As InvalidOperationException
+            MessageBox.Show(ex.Message)
+        End Try
 
 
     End Sub

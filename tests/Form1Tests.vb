@@ -34,6 +34,33 @@ Public Class Form1Tests
         End Using
     End Function
 
+    ' Runs the action, closing each message box it opens; returns how many were closed.
+    Private Shared Function FecharMensagens(acao As Action) As Integer
+        Dim fechados As Integer = 0
+        Dim fechador As New Timer With {.Interval = 200}
+        AddHandler fechador.Tick, Sub()
+                                      For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) TypeOf x IsNot Form1).ToArray()
+                                          f.Close()
+                                          fechados += 1
+                                      Next
+                                  End Sub
+        fechador.Start()
+        Try
+            acao()
+        Finally
+            fechador.Stop()
+        End Try
+        Return fechados
+    End Function
+
+    ' Presses the button on numbers it can't use: one message, and the list keeps only the Tag and the blank line.
+    Private Shared Sub MostraMensagemSemResultado(nomeBotao As String, numeros As String)
+        Using form = NovoForm(numeros)
+            Assert.Equal(1, FecharMensagens(AddressOf CType(Achar(form, nomeBotao), Button).PerformClick))
+            Assert.Equal(2, CType(Achar(form, "lbResultado"), ListBox).Items.Count)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub GerarArrayHabilitaOperadores()
         Using form = NovoForm(Numeros)
@@ -44,18 +71,9 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub GerarArrayComNumeroInvalidoMostraMensagem()
-        Dim fechados As Integer = 0
-        Dim fechador As New Timer With {.Interval = 200}
-        AddHandler fechador.Tick, Sub()
-                                      For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) TypeOf x IsNot Form1).ToArray()
-                                          f.Close()
-                                          fechados += 1
-                                      Next
-                                  End Sub
-        fechador.Start()
-        Using form = NovoForm("12, 3x")
-            fechador.Stop()
-            Assert.Equal(1, fechados)
+        Dim form As Form1 = Nothing
+        Assert.Equal(1, FecharMensagens(Sub() form = NovoForm("12, 3x")))
+        Using form
             Assert.True(Achar(form, "btnGerarArrayNumeros").Enabled)
             Assert.All(Operadores, Sub(nome) Assert.False(Achar(form, nome).Enabled, nome))
         End Using
@@ -89,6 +107,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub ElementAtMostraOSextoNumero()
         Assert.Equal({"O elemento no índice 5 é  :  8"}, Resultado("btnElementAt"))
+        MostraMensagemSemResultado("btnElementAt", "3, 5, 7")
     End Sub
 
     <Fact>
@@ -99,6 +118,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub LastMostraUltimoEUltimoPar()
         Assert.Equal({"Último número : 21", "Último número par : 8"}, Resultado("btnLast"))
+        MostraMensagemSemResultado("btnLast", "3, 5, 7")
     End Sub
 
     <Fact>
