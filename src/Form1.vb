@@ -13,7 +13,7 @@ Public Class Form1
             numerosString = txtNumeros.Text.Split(delimiters, StringSplitOptions.RemoveEmptyEntries)
             ' Int32.Parse throws on any token that is not an integer; the Catch shows the message,
             ' but nomes is already replaced by then.
-            numeros = Array.ConvertAll(Of String, Integer)(numerosString, New Converter(Of String, Integer)(Function(str) Int32.Parse(str)))
+            numeros = Array.ConvertAll(Of String, Integer)(numerosString, Function(str) Int32.Parse(str))
             HabilitaControlesButton()
             ' The button is disabled only after a successful parse, so the user can retry after an
             ' error. Once it is disabled, later edits to the text boxes are never read again.
@@ -30,8 +30,7 @@ Public Class Form1
             If TypeOf c Is TableLayoutPanel Then
                 For Each ctrl As Control In c.Controls
                     If TypeOf ctrl Is Button Then
-                        Dim btn As Button = CType(ctrl, Button)
-                        btn.Enabled = True
+                        ctrl.Enabled = True
                     End If
                 Next
             End If
