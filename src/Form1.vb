@@ -125,7 +125,7 @@ Public Class Form1
     Private Sub btnDistinct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDistinct.Click
         ajeitaListBox(btnDistinct)
         ' elimina a duplicidade de nomes 
-        Dim nomesDistinct = nomes.Select(Function(s) s).Distinct
+        Dim nomesDistinct = nomes.Distinct
 
         For Each s As String In nomesDistinct
             lbResultado.Items.Add(s)
