@@ -107,12 +107,12 @@ Public Class Form1
 
         ' The typed range variable casts each ArrayList item to String, so a non-string item would
         ' throw.
-        Dim frutasOrdenadas = From fruta As String In frutas _
-                              Select fruta
+        Dim frutasConvertidas = From fruta As String In frutas _
+                                Select fruta
 
         Dim sbFrutas As New Text.StringBuilder
 
-        For Each item As String In frutasOrdenadas
+        For Each item As String In frutasConvertidas
             sbFrutas.Append(item & ", ")
         Next
 
@@ -137,8 +137,8 @@ Public Class Form1
         ajeitaListBox(btnElementAt)
         'retorna o elemento 5 da lista ou seja sexto numero
         Try
-            Dim segundo As Integer = numeros.ElementAt(5)
-            lbResultado.Items.Add("O elemento no índice 5 é  :  " & segundo.ToString())
+            Dim sextoNumero As Integer = numeros.ElementAt(5)
+            lbResultado.Items.Add("O elemento no índice 5 é  :  " & sextoNumero.ToString())
         Catch ex As ArgumentOutOfRangeException
             MessageBox.Show(ex.Message)
         End Try
